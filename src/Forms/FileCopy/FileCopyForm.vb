@@ -18,5 +18,52 @@ Namespace Forms.FileCopy
             AddHandler _btnRun.Click, AddressOf btnRun_Click
             AddHandler _btnClose.Click, AddressOf btnClose_Click
         End Sub
+
+        Private Sub btnSrc_Click(sender As Object, e As EventArgs)
+            FolderBrowserDialog1.SelectedPath = _txtSrc.Text
+            If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then
+                _txtSrc.Text = FolderBrowserDialog1.SelectedPath
+            End If
+        End Sub
+
+        Private Sub btnDest_Click(sender As Object, e As EventArgs)
+            FolderBrowserDialog1.SelectedPath = _txtDest.Text
+            If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then
+                _txtDest.Text = FolderBrowserDialog1.SelectedPath
+            End If
+        End Sub
+
+        ''' <summary>
+        ''' Copies the files of each code's folder under the source into the same folder under the destination.
+        ''' </summary>
+        Private Sub btnRun_Click(sender As Object, e As EventArgs)
+            counter = 0
+            If _txtSrc.Text = "" OrElse _txtDest.Text = "" Then
+                Label7.Text = "写し元と写先のフォルダを指定してください"
+                Exit Sub
+            End If
+            If Not IO.Directory.Exists(_txtSrc.Text) Then
+                Label7.Text = "写し元のフォルダがありません: " & _txtSrc.Text
+                Exit Sub
+            End If
+            For i As Integer = 1 To R_MAX + S_MAX
+                Dim code As String = If(i <= R_MAX, rCodes(i), sCodes(i - R_MAX))
+                Dim srcDir As String = IO.Path.Combine(_txtSrc.Text, code)
+                If Not IO.Directory.Exists(srcDir) Then Continue For
+                Dim destDir As String = IO.Path.Combine(_txtDest.Text, code)
+                IO.Directory.CreateDirectory(destDir)
+                For Each srcFile As String In IO.Directory.GetFiles(srcDir)
+                    Dim destFile As String = IO.Path.Combine(destDir, IO.Path.GetFileName(srcFile))
+                    If IO.File.Exists(destFile) AndAlso Not ChkOverwrite.Checked Then Continue For
+                    IO.File.Copy(srcFile, destFile, True)
+                    counter += 1
+                Next
+            Next
+            Label7.Text = counter & " 個のファイルを写しました"
+        End Sub
+
+        Private Sub btnClose_Click(sender As Object, e As EventArgs)
+            Me.Close()
+        End Sub
     End Class
 End Namespace
