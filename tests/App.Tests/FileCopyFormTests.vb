@@ -27,10 +27,10 @@ Namespace Forms.FileCopy
         End Function
 
         Private Sub Run(source As String, destination As String, overwrite As Boolean)
-            form._txtSrc.Text = source
-            form._txtDest.Text = destination
+            form.txtSrc.Text = source
+            form.txtDest.Text = destination
             form.ChkOverwrite.Checked = overwrite
-            form._btnRun.PerformClick()
+            form.btnRun.PerformClick()
         End Sub
 
         <Fact>
@@ -91,20 +91,20 @@ Namespace Forms.FileCopy
                 End Sub
             timer.Start()
             Dim personal As String = Environment.GetFolderPath(Environment.SpecialFolder.Personal)
-            form._txtSrc.Text = src
-            form._txtDest.Text = dest
-            form._btnSrc.PerformClick()
-            Assert.Equal(personal, form._txtSrc.Text)
-            Assert.Equal(dest, form._txtDest.Text)
-            form._btnDest.PerformClick()
+            form.txtSrc.Text = src
+            form.txtDest.Text = dest
+            form.btnSrc.PerformClick()
+            Assert.Equal(personal, form.txtSrc.Text)
+            Assert.Equal(dest, form.txtDest.Text)
+            form.btnDest.PerformClick()
             timer.Dispose()
-            Assert.Equal(personal, form._txtDest.Text)
+            Assert.Equal(personal, form.txtDest.Text)
             Assert.Equal({src, dest}, openedAt)
         End Sub
 
         <Fact>
         Public Sub CloseClosesTheWindow()
-            form._btnClose.PerformClick()
+            form.btnClose.PerformClick()
             Assert.True(form.IsDisposed)
         End Sub
     End Class

@@ -20,17 +20,17 @@ Namespace Forms.FileCopy
         Private Sub InitializeComponent()
             Me.Label1 = New System.Windows.Forms.Label()
             Me.Label2 = New System.Windows.Forms.Label()
-            Me._txtSrc = New System.Windows.Forms.TextBox()
-            Me._txtDest = New System.Windows.Forms.TextBox()
+            Me.txtSrc = New System.Windows.Forms.TextBox()
+            Me.txtDest = New System.Windows.Forms.TextBox()
             Me.FolderBrowserDialog1 = New System.Windows.Forms.FolderBrowserDialog()
-            Me._btnSrc = New System.Windows.Forms.Button()
-            Me._btnDest = New System.Windows.Forms.Button()
-            Me._btnRun = New System.Windows.Forms.Button()
+            Me.btnSrc = New System.Windows.Forms.Button()
+            Me.btnDest = New System.Windows.Forms.Button()
+            Me.btnRun = New System.Windows.Forms.Button()
             Me.Label3 = New System.Windows.Forms.Label()
             Me.Label4 = New System.Windows.Forms.Label()
             Me.Label5 = New System.Windows.Forms.Label()
             Me.Label6 = New System.Windows.Forms.Label()
-            Me._btnClose = New System.Windows.Forms.Button()
+            Me.btnClose = New System.Windows.Forms.Button()
             Me.ChkOverwrite = New System.Windows.Forms.CheckBox()
             Me.Label7 = New System.Windows.Forms.Label()
             Me.SuspendLayout()
@@ -44,20 +44,20 @@ Namespace Forms.FileCopy
             Me.Label1.TabIndex = 0
             Me.Label1.Text = "写し元フォルダ"
             '
-            '_txtSrc
+            'txtSrc
             '
-            Me._txtSrc.Location = New System.Drawing.Point(110, 12)
-            Me._txtSrc.Name = "_txtSrc"
-            Me._txtSrc.Size = New System.Drawing.Size(360, 19)
-            Me._txtSrc.TabIndex = 1
+            Me.txtSrc.Location = New System.Drawing.Point(110, 12)
+            Me.txtSrc.Name = "txtSrc"
+            Me.txtSrc.Size = New System.Drawing.Size(360, 19)
+            Me.txtSrc.TabIndex = 1
             '
-            '_btnSrc
+            'btnSrc
             '
-            Me._btnSrc.Location = New System.Drawing.Point(480, 10)
-            Me._btnSrc.Name = "_btnSrc"
-            Me._btnSrc.Size = New System.Drawing.Size(75, 23)
-            Me._btnSrc.TabIndex = 2
-            Me._btnSrc.Text = "参照..."
+            Me.btnSrc.Location = New System.Drawing.Point(480, 10)
+            Me.btnSrc.Name = "btnSrc"
+            Me.btnSrc.Size = New System.Drawing.Size(75, 23)
+            Me.btnSrc.TabIndex = 2
+            Me.btnSrc.Text = "参照..."
             '
             'Label2
             '
@@ -68,20 +68,20 @@ Namespace Forms.FileCopy
             Me.Label2.TabIndex = 3
             Me.Label2.Text = "写先フォルダ"
             '
-            '_txtDest
+            'txtDest
             '
-            Me._txtDest.Location = New System.Drawing.Point(110, 42)
-            Me._txtDest.Name = "_txtDest"
-            Me._txtDest.Size = New System.Drawing.Size(360, 19)
-            Me._txtDest.TabIndex = 4
+            Me.txtDest.Location = New System.Drawing.Point(110, 42)
+            Me.txtDest.Name = "txtDest"
+            Me.txtDest.Size = New System.Drawing.Size(360, 19)
+            Me.txtDest.TabIndex = 4
             '
-            '_btnDest
+            'btnDest
             '
-            Me._btnDest.Location = New System.Drawing.Point(480, 40)
-            Me._btnDest.Name = "_btnDest"
-            Me._btnDest.Size = New System.Drawing.Size(75, 23)
-            Me._btnDest.TabIndex = 5
-            Me._btnDest.Text = "参照..."
+            Me.btnDest.Location = New System.Drawing.Point(480, 40)
+            Me.btnDest.Name = "btnDest"
+            Me.btnDest.Size = New System.Drawing.Size(75, 23)
+            Me.btnDest.TabIndex = 5
+            Me.btnDest.Text = "参照..."
             '
             'ChkOverwrite
             '
@@ -137,39 +137,39 @@ Namespace Forms.FileCopy
             Me.Label7.TabIndex = 11
             Me.Label7.Text = "フォルダを選んで実行を押してください"
             '
-            '_btnRun
+            'btnRun
             '
-            Me._btnRun.Location = New System.Drawing.Point(399, 205)
-            Me._btnRun.Name = "_btnRun"
-            Me._btnRun.Size = New System.Drawing.Size(75, 23)
-            Me._btnRun.TabIndex = 12
-            Me._btnRun.Text = "実行"
+            Me.btnRun.Location = New System.Drawing.Point(399, 205)
+            Me.btnRun.Name = "btnRun"
+            Me.btnRun.Size = New System.Drawing.Size(75, 23)
+            Me.btnRun.TabIndex = 12
+            Me.btnRun.Text = "実行"
             '
-            '_btnClose
+            'btnClose
             '
-            Me._btnClose.Location = New System.Drawing.Point(480, 205)
-            Me._btnClose.Name = "_btnClose"
-            Me._btnClose.Size = New System.Drawing.Size(75, 23)
-            Me._btnClose.TabIndex = 13
-            Me._btnClose.Text = "閉じる"
+            Me.btnClose.Location = New System.Drawing.Point(480, 205)
+            Me.btnClose.Name = "btnClose"
+            Me.btnClose.Size = New System.Drawing.Size(75, 23)
+            Me.btnClose.TabIndex = 13
+            Me.btnClose.Text = "閉じる"
             '
             'FileCopyForm
             '
             Me.ClientSize = New System.Drawing.Size(567, 240)
             Me.Controls.Add(Me.Label1)
-            Me.Controls.Add(Me._txtSrc)
-            Me.Controls.Add(Me._btnSrc)
+            Me.Controls.Add(Me.txtSrc)
+            Me.Controls.Add(Me.btnSrc)
             Me.Controls.Add(Me.Label2)
-            Me.Controls.Add(Me._txtDest)
-            Me.Controls.Add(Me._btnDest)
+            Me.Controls.Add(Me.txtDest)
+            Me.Controls.Add(Me.btnDest)
             Me.Controls.Add(Me.ChkOverwrite)
             Me.Controls.Add(Me.Label3)
             Me.Controls.Add(Me.Label4)
             Me.Controls.Add(Me.Label5)
             Me.Controls.Add(Me.Label6)
             Me.Controls.Add(Me.Label7)
-            Me.Controls.Add(Me._btnRun)
-            Me.Controls.Add(Me._btnClose)
+            Me.Controls.Add(Me.btnRun)
+            Me.Controls.Add(Me.btnClose)
             Me.Name = "FileCopyForm"
             Me.Text = "フォルダのコピー"
             Me.ResumeLayout(False)
@@ -179,17 +179,17 @@ Namespace Forms.FileCopy
 
         Friend WithEvents Label1 As System.Windows.Forms.Label
         Friend WithEvents Label2 As System.Windows.Forms.Label
-        Friend WithEvents _txtSrc As System.Windows.Forms.TextBox
-        Friend WithEvents _txtDest As System.Windows.Forms.TextBox
+        Friend WithEvents txtSrc As System.Windows.Forms.TextBox
+        Friend WithEvents txtDest As System.Windows.Forms.TextBox
         Friend WithEvents FolderBrowserDialog1 As System.Windows.Forms.FolderBrowserDialog
-        Friend WithEvents _btnSrc As System.Windows.Forms.Button
-        Friend WithEvents _btnDest As System.Windows.Forms.Button
-        Friend WithEvents _btnRun As System.Windows.Forms.Button
+        Friend WithEvents btnSrc As System.Windows.Forms.Button
+        Friend WithEvents btnDest As System.Windows.Forms.Button
+        Friend WithEvents btnRun As System.Windows.Forms.Button
         Friend WithEvents Label3 As System.Windows.Forms.Label
         Friend WithEvents Label4 As System.Windows.Forms.Label
         Friend WithEvents Label5 As System.Windows.Forms.Label
         Friend WithEvents Label6 As System.Windows.Forms.Label
-        Friend WithEvents _btnClose As System.Windows.Forms.Button
+        Friend WithEvents btnClose As System.Windows.Forms.Button
         Friend WithEvents ChkOverwrite As System.Windows.Forms.CheckBox
         Friend WithEvents Label7 As System.Windows.Forms.Label
     End Class

@@ -13,23 +13,23 @@ Namespace Forms.FileCopy
             InitializeComponent()
             ' Must follow InitializeComponent, which creates the buttons; AddHandler on Nothing
             ' throws.
-            AddHandler _btnSrc.Click, AddressOf btnSrc_Click
-            AddHandler _btnDest.Click, AddressOf btnDest_Click
-            AddHandler _btnRun.Click, AddressOf btnRun_Click
-            AddHandler _btnClose.Click, AddressOf btnClose_Click
+            AddHandler btnSrc.Click, AddressOf btnSrc_Click
+            AddHandler btnDest.Click, AddressOf btnDest_Click
+            AddHandler btnRun.Click, AddressOf btnRun_Click
+            AddHandler btnClose.Click, AddressOf btnClose_Click
         End Sub
 
         Private Sub btnSrc_Click(sender As Object, e As EventArgs)
-            FolderBrowserDialog1.SelectedPath = _txtSrc.Text
+            FolderBrowserDialog1.SelectedPath = txtSrc.Text
             If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then
-                _txtSrc.Text = FolderBrowserDialog1.SelectedPath
+                txtSrc.Text = FolderBrowserDialog1.SelectedPath
             End If
         End Sub
 
         Private Sub btnDest_Click(sender As Object, e As EventArgs)
-            FolderBrowserDialog1.SelectedPath = _txtDest.Text
+            FolderBrowserDialog1.SelectedPath = txtDest.Text
             If FolderBrowserDialog1.ShowDialog() = DialogResult.OK Then
-                _txtDest.Text = FolderBrowserDialog1.SelectedPath
+                txtDest.Text = FolderBrowserDialog1.SelectedPath
             End If
         End Sub
 
@@ -38,19 +38,19 @@ Namespace Forms.FileCopy
         ''' </summary>
         Private Sub btnRun_Click(sender As Object, e As EventArgs)
             counter = 0
-            If _txtSrc.Text = "" OrElse _txtDest.Text = "" Then
+            If txtSrc.Text = "" OrElse txtDest.Text = "" Then
                 Label7.Text = "写し元と写先のフォルダを指定してください"
                 Exit Sub
             End If
-            If Not IO.Directory.Exists(_txtSrc.Text) Then
-                Label7.Text = "写し元のフォルダがありません: " & _txtSrc.Text
+            If Not IO.Directory.Exists(txtSrc.Text) Then
+                Label7.Text = "写し元のフォルダがありません: " & txtSrc.Text
                 Exit Sub
             End If
             For i As Integer = 1 To R_MAX + S_MAX
                 Dim code As String = If(i <= R_MAX, rCodes(i), sCodes(i - R_MAX))
-                Dim srcDir As String = IO.Path.Combine(_txtSrc.Text, code)
+                Dim srcDir As String = IO.Path.Combine(txtSrc.Text, code)
                 If Not IO.Directory.Exists(srcDir) Then Continue For
-                Dim destDir As String = IO.Path.Combine(_txtDest.Text, code)
+                Dim destDir As String = IO.Path.Combine(txtDest.Text, code)
                 IO.Directory.CreateDirectory(destDir)
                 For Each srcFile As String In IO.Directory.GetFiles(srcDir)
                     Dim destFile As String = IO.Path.Combine(destDir, IO.Path.GetFileName(srcFile))
